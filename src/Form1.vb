@@ -6,6 +6,14 @@ Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 #Region " Windows Forms Designer generated code "
 
+	Public Sub New()
+		MyBase.New()
+
+		'This call is required by the Windows Form Designer.
+		InitializeComponent()
+
+	End Sub
+
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
 
