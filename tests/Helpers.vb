@@ -1,7 +1,9 @@
 Imports System.Diagnostics
 Imports System.IO
 Imports System.Net
+Imports System.Net.Sockets
 Imports System.Reflection
+Imports System.Text
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -76,6 +78,39 @@ Friend Class Site
     Sub Dispose() Implements IDisposable.Dispose
         Server.Kill()
         Server.WaitForExit()
+    End Sub
+End Class
+
+' A page of the test's own, answered at every address through the default proxy.
+Friend Class OwnPage
+    Implements IDisposable
+
+    Private ReadOnly Listener As New TcpListener(IPAddress.Loopback, 0)
+
+    Sub New(ByVal body As String)
+        Listener.Start()
+        WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", CType(Listener.LocalEndpoint, IPEndPoint).Port)
+        Dim answer As Byte() = Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: " & body.Length & vbCrLf & vbCrLf & body)
+        Dim serve As New Thread(
+            Sub()
+                Try
+                    Do
+                        Using client As TcpClient = Listener.AcceptTcpClient(), stream As NetworkStream = client.GetStream()
+                            Dim reader As New StreamReader(stream)
+                            Do While reader.ReadLine() <> ""
+                            Loop
+                            stream.Write(answer, 0, answer.Length)
+                        End Using
+                    Loop
+                Catch ex As SocketException
+                End Try
+            End Sub)
+        serve.IsBackground = True
+        serve.Start()
+    End Sub
+
+    Sub Dispose() Implements IDisposable.Dispose
+        Listener.Stop()
     End Sub
 End Class
 

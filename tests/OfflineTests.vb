@@ -18,6 +18,15 @@ Public Class OfflineTests
     End Sub
 
     <Fact>
+    Sub OfficialTimeIsReadBeforePdtWhenNoPstFollows()
+        Using page As New OwnPage("<html><body>The official eBay Time is now:<br> Jul 04, 2026 09:15:00 PDT</body></html>")
+            Dim frm As New Form1()
+            GetEbayTime.FindOfficialEbayTime(frm)
+            Assert.Equal(" Jul 04, 2026 09:15:00 ", frm.txtEbayTime.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Sub LicenceCheckWithoutStoredKeyRunsInTrialMode()
         Dim frm As New Form1()
         Dim said As List(Of String) = Answer(Sub() CheckLicense.GenerateKey(frm))
