@@ -31,7 +31,8 @@ Public Class SiteTests
         Assert.Equal("1", Form.txtQuantity.Text)
         Assert.Equal("00", Form.txtSnipeMinute.Text)
         Assert.Equal("30", Form.txtSnipeSecond.Text)
-        Assert.Equal({"Invalid Quantity", "Enter 0 - 59 Please", "Invalid number of Minutes"}, said)
+        ' A tick can run again while an earlier tick's message is open, so the order may vary.
+        Assert.Equal({"Enter 0 - 59 Please", "Invalid Quantity", "Invalid number of Minutes"}, said.OrderBy(Function(m) m, StringComparer.Ordinal))
         Form.txtSnipeSecond.Text = "60"
         Assert.Equal({"Invalid Number of Seconds"}, Answer(Sub() Wait(3, Function() Form.txtSnipeSecond.Text = "30")))
     End Sub
