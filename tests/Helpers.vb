@@ -119,11 +119,12 @@ Public MustInherit Class StartedForm
     Implements IDisposable
 
     Friend ReadOnly Site As New Site()
-    Friend ReadOnly Form As New Form1()
+    Friend ReadOnly Form As Form1
     Friend ReadOnly StartUp As List(Of String)
 
     Sub New()
         Try
+            Form = New Form1()
             StartUp = Answer(Sub() Form.Show())
         Catch
             Dispose()
@@ -141,9 +142,11 @@ Public MustInherit Class StartedForm
     End Sub
 
     Sub Dispose() Implements IDisposable.Dispose
-        Form.EbayTime.Stop()
-        Form.CountDown.Stop()
-        Form.Dispose()
+        If Form IsNot Nothing Then
+            Form.EbayTime.Stop()
+            Form.CountDown.Stop()
+            Form.Dispose()
+        End If
         Site.Dispose()
     End Sub
 End Class
