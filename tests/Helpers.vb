@@ -10,8 +10,8 @@ Imports System.Threading
 
 ' Answers the program's dialogs the way a person would, and lets its timers run.
 Friend Module Dialogs
-    ' Runs the action; each message box it opens is answered with its button and its text kept; each
-    ' other dialog is handed once to answer, from the dialog's own message loop.
+    ' Runs the action; each message box it opens is closed, as its OK button would, and its text kept;
+    ' each other dialog is handed once to answerDialog, from the dialog's own message loop.
     Function Answer(ByVal action As Action, Optional ByVal answerDialog As Action(Of Form) = Nothing) As List(Of String)
         Dim said As New List(Of String)
         Dim seen As New HashSet(Of Form)
@@ -53,7 +53,6 @@ Friend Class Site
 
     Private ReadOnly Server As Process
     Friend ReadOnly Console As New List(Of String)
-    Friend ReadOnly Port As Integer
 
     Sub New()
         Dim here As String = Path.GetDirectoryName(GetType(Site).Assembly.Location)
@@ -70,9 +69,9 @@ Friend Class Site
         Server.BeginOutputReadLine()
         listening.WaitOne(10000)
         ' The first line is "listening on http://127.0.0.1:PORT/".
-        Port = CInt(Console(0).Split(":"c)(2).TrimEnd("/"c))
+        Dim port As Integer = CInt(Console(0).Split(":"c)(2).TrimEnd("/"c))
         Console.Clear()
-        WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", Port)
+        WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", port)
     End Sub
 
     Sub Dispose() Implements IDisposable.Dispose
