@@ -158,9 +158,9 @@ Partial Public Class Form1
 
     Function DisplayTime()
 
-        ' Text still equal to "txtEbayTime" is taken to mean the site clock was never read into
-        ' the box.
-        If txtEbayTime.Text = "txtEbayTime" Then
+        ' Text that is no date, such as the designer's "txtEbayTime", means the site clock was never
+        ' read into the box.
+        If Not IsDate(txtEbayTime.Text) Then
             TimeError()
         Else
             CurrentEbayTime = CDate(txtEbayTime.Text)

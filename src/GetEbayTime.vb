@@ -26,6 +26,9 @@ Module GetEbayTime
             ' Reached when no PST follows, because Substring throws past the end, so the scan is
             ' retried with PDT.
             pst = frm.txtAxWebBrowser2.Text.IndexOf("The official eBay Time is now:")
+            ' With no marker, or no PDT after it, txtEbayTime keeps its text, and DisplayTime reports
+            ' that the clock could not be read.
+            If pst = -1 OrElse frm.txtAxWebBrowser2.Text.IndexOf("PDT", pst) = -1 Then Exit Function
             While frm.txtAxWebBrowser2.Text.Substring(pst, 3) <> "PDT"
                 pst += 1
             End While

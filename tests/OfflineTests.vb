@@ -27,6 +27,17 @@ Public Class OfflineTests
     End Sub
 
     <Fact>
+    Sub StartUpReportsTheClockWhenTheTimePageHoldsNoTime()
+        For Each body As String In {"<html><body>Service unavailable</body></html>",
+                                    "<html><body>The official eBay Time is now:<br> shortly after noon PST</body></html>"}
+            Using page As New OwnPage(body), frm As New Form1()
+                Assert.Equal({"Unable to reach EBay Time Clock! Please check your Internet Connection.", "You are running in TRIAL MODE"}, Answer(Sub() frm.Show()))
+                Assert.False(frm.EbayTime.Enabled)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Sub LicenceCheckWithoutStoredKeyRunsInTrialMode()
         Dim frm As New Form1()
         Dim said As List(Of String) = Answer(Sub() CheckLicense.GenerateKey(frm))
