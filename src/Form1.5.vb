@@ -86,7 +86,7 @@ Partial Public Class Form1
                 Try
                     LoadItem.GetItemNumber(Me)
                 Catch ex As Exception
-
+                    MessageBox.Show("Unable to Locate Item Number", "EZBidder", MessageBoxButtons.OK)
                 End Try
             Case 137
                 Try
@@ -195,11 +195,11 @@ Partial Public Class Form1
             intLoc = txtAxWebBrowser1.Text.IndexOf("end time ")
 
             ' Adding 8 lands on the space after "end time", so the 19 characters taken start with
-            ' that space. If fewer than 19 characters follow, Substring throws instead of reaching
-            ' IsDate.
+            ' that space. With no marker (IndexOf's -1 becomes 7) or fewer than 19 characters after
+            ' it, EndDate stays empty and IsDate rejects it.
             intLoc = intLoc + 8
 
-            EndDate = txtAxWebBrowser1.Text.Substring(intLoc, 19)
+            If intLoc >= 8 And intLoc + 19 <= txtAxWebBrowser1.Text.Length Then EndDate = txtAxWebBrowser1.Text.Substring(intLoc, 19)
 
             Dim TempDate As String
 
@@ -397,9 +397,9 @@ Partial Public Class Form1
                     ' A tick must land inside the chosen second to match, so the CountDown
                     ' interval has to stay below one second for the trigger to fire.
                     If tempSpan.Second.ToString = TimeSecond Then
-                        ' Fires only while button 137 is disabled, that is, while AutoBidOn has
-                        ' armed it.
-                        If Not ToolBar1.Buttons(137).Enabled = True Then
+                        ' Fires only while the auction runs and button 137 is disabled, that is,
+                        ' while AutoBidOn has armed it.
+                        If diff > 0 And Not ToolBar1.Buttons(137).Enabled = True Then
                             BuildBid()
                         End If
                     End If
