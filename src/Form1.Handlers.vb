@@ -201,16 +201,12 @@ Partial Public Class Form1
 
             If intLoc >= 8 And intLoc + 19 <= txtAxWebBrowser1.Text.Length Then EndDate = txtAxWebBrowser1.Text.Substring(intLoc, 19)
 
-            Dim TempDate As String
-
             If IsDate(EndDate) Then
 
                 EndTime = CDate(EndDate)
 
                 ' The short formats drop the seconds, so the box shows the end only to the minute.
-                TempDate = EndTime.ToShortDateString & " " & EndTime.ToShortTimeString
-
-                txtEndTime.Text = TempDate.ToString
+                txtEndTime.Text = EndTime.ToShortDateString & " " & EndTime.ToShortTimeString
 
                 CountDiff = DateDiff(DateInterval.Second, Now, EndTime)
 
@@ -396,7 +392,7 @@ Partial Public Class Form1
                     TimeSecond = txtSnipeSecond.Text
                     ' A tick must land inside the chosen second to match, so the CountDown
                     ' interval has to stay below one second for the trigger to fire.
-                    If tempSpan.Second.ToString = TimeSecond Then
+                    If tempSpan.Second = TimeSecond Then
                         ' Fires only while the auction runs and button 137 is disabled, that is,
                         ' while AutoBidOn has armed it.
                         If diff > 0 And Not ToolBar1.Buttons(137).Enabled = True Then
